@@ -1,0 +1,15 @@
+Imports DevExpress.XtraBars.Customization
+
+''' <summary>
+''' Hosts the XtraBars customization panel, docked to fill this fixed-size dialog.
+''' </summary>
+Public Class CustomizationDialog
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+End Class
