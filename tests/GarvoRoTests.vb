@@ -16,7 +16,7 @@ Public Class GarvoRoTests
     Public Sub QuitClosesTheWindow()
         Dim form As New GarvoRo.Form1()
         form.Show()
-        form.QuitToolStripMenuItem.PerformClick()
+        Ends(Sub() form.QuitToolStripMenuItem.PerformClick())
         Assert.False(form.Visible)
     End Sub
 End Class

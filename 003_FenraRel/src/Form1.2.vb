@@ -578,6 +578,32 @@ Partial Public Class Form1
         End Get
     End Property
 
+    ''' <summary>The document of WebBrowser5, the main browser; Nothing until a page has loaded.</summary>
+    Public ReadOnly Property Document As HtmlDocument
+        Get
+            Return WebBrowser5.Document
+        End Get
+    End Property
+
+    Public ReadOnly Property DocumentTitle As String
+        Get
+            Return WebBrowser5.DocumentTitle
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Opens the page's find box through IOleCommandTarget, as ToolStripMenuItem18_Click opens its
+    ''' source view.
+    ''' </summary>
+    Public Sub ShowFindDialog()
+        Dim pDom As IOleCommandTarget = Document.DomDocument
+        pDom.Exec(cmdGUID, OLECMDID.OLECMDID_FIND, 0, Nothing, Nothing)
+    End Sub
+
+    Public Sub ShowOpen()
+        ToolStripButton5.PerformClick()
+    End Sub
+
     Private Sub Button1_Click_1(sender As Object, e As EventArgs)
         frmSettings.ShowDialog()
     End Sub

@@ -1,0 +1,9 @@
+''' <summary>
+''' About Web: says what the community site is and shows its address.
+''' </summary>
+Public Class about
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+End Class

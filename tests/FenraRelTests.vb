@@ -1,0 +1,93 @@
+Imports FenraRel
+
+Public Class FenraRelTests
+    ''' <summary>The default instance, which the program starts and AppManager hands out.</summary>
+    Private Function Shown() As Form1
+        Dim form = FenraRel.My.MyProject.Forms.Form1
+        form.Show()
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub AboutWebAndAboutClientOpenTheirs()
+        Using form = Shown()
+            Assert.NotNull(Opens(Of about)(Sub() form.AboutWebToolStripMenuItem.PerformClick()))
+            Dim client = Opens(Of AboutClient)(Sub() form.AboutClientToolStripMenuItem.PerformClick())
+            Assert.Contains(GetType(Form1).Assembly.GetName().Version.ToString(), client.LabelVersion.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub QuitCancelKeepsTheWindow()
+        Using form = Shown()
+            Assert.NotNull(Opens(Of Quit)(Sub() form.QuitToolStripMenuItem.PerformClick(), Sub(d) d.Cancel_Button.PerformClick()))
+            Assert.True(form.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub QuitOkEndsTheProgram()
+        Dim form = Shown()
+        Ends(Sub() Assert.NotNull(Opens(Of Quit)(Sub() form.QuitToolStripMenuItem.PerformClick())))
+        Assert.False(form.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub PreferenceSavesThePasswordFieldsAndCancelLeavesThem()
+        Using form = Shown()
+            Assert.NotNull(Opens(Of frmSettings)(Sub() form.PreferenceToolStripMenuItem.PerformClick(),
+                                  Sub(d)
+                                      d.TextBox1.Text = "pass" & vbCrLf & "pin"
+                                      d.OK_Button.PerformClick()
+                                  End Sub))
+            Assert.Equal({"pass", "pin"}, FenraRel.My.Settings.PasswordFields.Cast(Of String)())
+            Assert.NotNull(Opens(Of frmSettings)(Sub() form.PreferenceToolStripMenuItem.PerformClick(),
+                                  Sub(d)
+                                      Assert.Equal({"pass", "pin"}, d.TextBox1.Lines)
+                                      d.TextBox1.Text = "other"
+                                      d.Cancel_Button.PerformClick()
+                                  End Sub))
+            Assert.Equal({"pass", "pin"}, FenraRel.My.Settings.PasswordFields.Cast(Of String)())
+            FenraRel.My.Settings.Reset()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HideMainbarAndHideToolbarHideAndShowTheirBars()
+        Using form = Shown()
+            form.HideMainbarToolStripMenuItem.PerformClick()
+            Assert.False(form.MenuStrip1.Visible)
+            form.HideMainbarToolStripMenuItem.PerformClick()
+            Assert.True(form.MenuStrip1.Visible)
+            form.HideToolbarToolStripMenuItem.PerformClick()
+            Assert.False(form.ToolStrip1.Visible)
+            form.HideToolbarToolStripMenuItem.PerformClick()
+            Assert.True(form.ToolStrip1.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FullScreenModeAndNormalMode()
+        ' Without a window manager Xvfb maximizes nothing, so the window is not shown here.
+        Using form As New Form1()
+            form.FullScreenModeToolStripMenuItem.PerformClick()
+            Assert.Equal(FormBorderStyle.None, form.FormBorderStyle)
+            Assert.Equal(FormWindowState.Maximized, form.WindowState)
+            Assert.True(form.TopMost)
+            form.NormalModeToolStripMenuItem.PerformClick()
+            Assert.Equal(FormWindowState.Normal, form.WindowState)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PageMenuOpensSecurityInfoGrabImagesAndPropertiesEmptyWithNoPage()
+        Using form = Shown()
+            Dim info = Opens(Of frmSecInfo)(Sub() form.ToolStripMenuItem21.PerformClick())
+            Assert.Equal("", info.LabelAddress.Text)
+            Dim images = Opens(Of frmScrapeImages)(Sub() form.ToolStripMenuItem14.PerformClick())
+            Assert.Empty(images.ListBox1.Items)
+            Dim properties = Opens(Of frmProperties)(Sub() form.ToolStripMenuItem19.PerformClick())
+            Assert.Null(properties.PropertyGrid1.SelectedObject)
+        End Using
+    End Sub
+End Class
