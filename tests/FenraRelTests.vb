@@ -9,6 +9,22 @@ Public Class FenraRelTests
     End Function
 
     <Fact>
+    Public Sub MainWindowOpensWithItsMenusAndTabsLabelledAndTheTabsFillingIt()
+        Using form = Shown()
+            Assert.Equal("LorreVik Community Client", form.Text)
+            Assert.All(form.MenuStrip1.Items.Cast(Of ToolStripItem)(), Sub(item) Assert.NotEmpty(item.Text))
+            Assert.Equal("Run As Administrator", form.RunAsToolStripMenuItem.Text)
+            Assert.Equal({"Portal", "Simtropolis", "Cities XL", "Home", "Forum GC", "Help", "Workshop", "Chat", "Search"},
+                         form.XtraTabControl1.TabPages.Cast(Of TabPage)().Select(Function(page) page.Text))
+            Assert.Same(form.XtraTabPage5, form.XtraTabControl1.SelectedTab)
+            form.ClientSize = New Drawing.Size(1400, 800)
+            Assert.Equal(1400, form.XtraTabControl1.Width)
+            Assert.InRange(form.StatusStrip1.Top - form.XtraTabControl1.Bottom, 0, 8)
+            Assert.Equal(DockStyle.Fill, form.WebBrowser5.Dock)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AboutWebAndAboutClientOpenTheirs()
         Using form = Shown()
             Assert.NotNull(Opens(Of about)(Sub() form.AboutWebToolStripMenuItem.PerformClick()))
