@@ -10,7 +10,7 @@ Module Dialogs
         AddHandler timer.Tick,
             Sub()
                 ticks += 1
-                seen = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                seen = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal)
                 If seen IsNot Nothing Then
                     timer.Stop()
                     If act Is Nothing Then CType(seen.Controls.Find("OK_Button", True)(0), Button).PerformClick() Else act(seen)

@@ -96,6 +96,65 @@ Public Class FenraRelTests
     End Sub
 
     <Fact>
+    Public Sub MiniHidesTheWindowAndTheTrayMenuHoldsItsItems()
+        Dim form = Shown()
+        form.MiniToolStripMenuItem.PerformClick()
+        Assert.False(form.Visible)
+        Assert.True(form.NotifyIcon1.Visible)
+        Dim tray = form.NotifyIcon1.ContextMenuStrip
+        Assert.Equal({"Updater", "Get More Mods", "Get More Maps", "Get More Assets", "Login", "Login With", "My Account", "Preferences", "Quit"},
+                     tray.Items.OfType(Of ToolStripMenuItem)().Select(Function(item) item.Text))
+        Assert.NotNull(Opens(Of UpdaterDialog1)(Sub() tray.Items(0).PerformClick()))
+        Ends(Sub() form.QuitToolStripMenuItem1.PerformClick())
+        Assert.True(form.IsDisposed OrElse Not Application.OpenForms.Cast(Of Form)().Contains(form))
+    End Sub
+
+    <Fact>
+    Public Sub CustomizeToolbarAndTheSecondSecurityInfoOpenTheirDialogs()
+        Using form = Shown()
+            Assert.NotNull(Opens(Of CustomizationDialog)(Sub() form.CustomizeToolbarToolStripMenuItem.PerformClick(), Sub(d) d.Close()))
+            Assert.NotNull(Opens(Of frmSecInfo)(Sub() form.ToolStripMenuItem13.PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StartDownloadSavesTheAddressBarsFileInDownloads()
+        Dim body = Text.Encoding.ASCII.GetBytes("downloaded by the client")
+        Dim port = New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        port.Start()
+        Dim address = "http://127.0.0.1:" & CType(port.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        port.Stop()
+        Using server As New Net.HttpListener()
+            server.Prefixes.Add(address)
+            server.Start()
+            server.BeginGetContext(Sub(result)
+                                       Dim response = server.EndGetContext(result).Response
+                                       response.ContentLength64 = body.Length
+                                       response.OutputStream.Write(body, 0, body.Length)
+                                       response.Close()
+                                   End Sub, Nothing)
+            Dim saved = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Downloads", "client-test.txt")
+            IO.File.Delete(saved)
+            Using form = Shown()
+                form.SearchControl2.Text = address & "client-test.txt"
+                form.btnStartDownload.PerformClick()
+                Assert.Equal("Download in Progress", form.btnStartDownload.Text)
+                ' The completion handler shows a message box, which the timer closes.
+                Opens(Of Form)(Sub()
+                                   Dim waited = Stopwatch.StartNew()
+                                   Do Until form.btnStartDownload.Enabled OrElse waited.Elapsed.TotalSeconds > 20
+                                       Application.DoEvents()
+                                       Threading.Thread.Sleep(10)
+                                   Loop
+                               End Sub, Sub(box) box.Close())
+                Assert.Equal("Start Download", form.btnStartDownload.Text)
+            End Using
+            Assert.Equal(body, IO.File.ReadAllBytes(saved))
+            IO.File.Delete(saved)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PageMenuOpensSecurityInfoGrabImagesAndPropertiesEmptyWithNoPage()
         Using form = Shown()
             Dim info = Opens(Of frmSecInfo)(Sub() form.ToolStripMenuItem21.PerformClick())

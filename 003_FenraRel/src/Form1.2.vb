@@ -265,7 +265,7 @@ Partial Public Class Form1
         Process.Start("steam://open/settings")
     End Sub
 
-    Private Sub SteamFriendsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SteamFriendsToolStripMenuItem.Click
+    Private Sub SteamFriendsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SteamFriendsToolStripMenuItem.Click, ViewFriendsToolStripMenuItem.Click
         Process.Start("steam://friends")
     End Sub
 
@@ -422,7 +422,7 @@ Partial Public Class Form1
         ToolStripButton1.Enabled = WebBrowser5.CanGoBack
     End Sub
 
-    Private Sub SearchControl1_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub SearchControl1_KeyDown(sender As Object, e As KeyEventArgs) Handles SearchControl1.KeyDown
         ' Only Enter starts a search, and the query text is appended exactly as typed. Other keys
         ' reach SearchControl1 as usual.
         If (e.KeyCode = Keys.Enter) Then
@@ -517,11 +517,11 @@ Partial Public Class Form1
         Shell("rundll32.exe shell32.dll,Control_RunDLL inetcpl.cpl,,0", vbNormalFocus)
     End Sub
 
-    Private Sub OrganizeFavoritesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OrganizeFavoritesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem22.Click
         AppManager.ShowOrganizeFavorites()
     End Sub
 
-    Private Sub AddToFavoritesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AddToFavoritesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
         AppManager.CurrentBrowser.AddToFavorites(WebBrowser.Url.ToString, WebBrowser.DocumentTitle)
     End Sub
 
@@ -616,8 +616,8 @@ Partial Public Class Form1
         End With
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             ' ReadAllText loads the whole file, and DocumentText renders it as HTML whatever its
-            ' extension. If the dialog is cancelled, WebBrowser1 is left unchanged.
-            WebBrowser1.DocumentText = File.ReadAllText(OpenFileDialog1.FileName)
+            ' extension. If the dialog is cancelled, WebBrowser5 is left unchanged.
+            WebBrowser5.DocumentText = File.ReadAllText(OpenFileDialog1.FileName)
         End If
 
     End Sub
@@ -633,7 +633,7 @@ Partial Public Class Form1
             ' On Cancel, FileName stays empty. VB compares Nothing as an empty string, so this
             ' test is True only when a file was picked.
             If DialogBox.FileName > Nothing Then
-                WebBrowser1.Navigate(DialogBox.FileName)
+                WebBrowser5.Navigate(DialogBox.FileName)
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message.ToString)
@@ -672,7 +672,11 @@ Partial Public Class Form1
         AddHandler client.DownloadProgressChanged, AddressOf client_ProgressChanged
         AddHandler client.DownloadFileCompleted, AddressOf client_DownloadCompleted
 
-        client.DownloadFileAsync(New Uri("SomeURL"), "SomePlaceOnHardDrive")
+        ' The address bar's address is saved under its file name in the user's Downloads folder.
+        Dim address As New Uri(SearchControl2.Text)
+        Dim downloads = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Downloads")
+        Directory.CreateDirectory(downloads)
+        client.DownloadFileAsync(address, Path.Combine(downloads, Path.GetFileName(address.LocalPath)))
 
         btnStartDownload.Text = "Download in Progress"
         ' The button stays disabled until client_DownloadCompleted enables it again, so a second
@@ -711,15 +715,19 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub WebBrowser1_DocumentTitleChanged(sender As Object, e As EventArgs) Handles WebBrowser1.DocumentTitleChanged
+    Private Sub WebBrowser1_DocumentTitleChanged(sender As Object, e As EventArgs) Handles WebBrowser5.DocumentTitleChanged
         SearchControl2.Text = WebBrowser5.Url.ToString
     End Sub
 
-    Private Sub WebBrowser1_Navigated(sender As Object, e As WebBrowserNavigatedEventArgs) Handles WebBrowser1.Navigated
+    Private Sub WebBrowser1_Navigated(sender As Object, e As WebBrowserNavigatedEventArgs) Handles WebBrowser5.Navigated
         SearchControl2.Text = WebBrowser5.Url.ToString
     End Sub
 
-    Private Sub ToolStripMenuItem13_Click(sender As Object, e As EventArgs)
+    Private Sub CustomizeToolbarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CustomizeToolbarToolStripMenuItem.Click
+        CustomizationDialog.ShowDialog()
+    End Sub
+
+    Private Sub ToolStripMenuItem13_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem13.Click
         Dim frmSecInfo As New frmSecInfo()
         frmSecInfo.ShowDialog(Me)
 

@@ -252,6 +252,8 @@ Partial Class Form1
         Me.MiniToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.btnStartDownload = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripStatusLabel2 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
+        Me.ContextMenuStrip2 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator36 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
@@ -1646,6 +1648,17 @@ Partial Class Form1
         Me.ToolStripStatusLabel2.Name = "ToolStripStatusLabel2"
         resources.ApplyResources(Me.ToolStripStatusLabel2, "ToolStripStatusLabel2")
         '
+        'NotifyIcon1
+        '
+        Me.NotifyIcon1.ContextMenuStrip = Me.ContextMenuStrip2
+        resources.ApplyResources(Me.NotifyIcon1, "NotifyIcon1")
+        Me.NotifyIcon1.Visible = True
+        '
+        'ContextMenuStrip2
+        '
+        Me.ContextMenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.ToolStripSeparator36, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4, Me.ToolStripMenuItem5, Me.ToolStripSeparator37, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripSeparator38, Me.ToolStripMenuItem8, Me.ToolStripSeparator41, Me.ToolStripMenuItem12, Me.ToolStripSeparator42, Me.QuitToolStripMenuItem1})
+        Me.ContextMenuStrip2.Name = "ContextMenuStrip2"
+        '
         'ToolStripMenuItem2
         '
         Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
@@ -2012,6 +2025,7 @@ Partial Class Form1
         '
         'XtraTabPage8
         '
+        Me.XtraTabPage8.Controls.Add(Me.WebBrowser)
         Me.XtraTabPage8.Name = "XtraTabPage8"
         resources.ApplyResources(Me.XtraTabPage8, "XtraTabPage8")
         '
