@@ -358,6 +358,8 @@ Partial Class Form1
         '
         'HideMainbarToolStripMenuItem
         '
+        Me.HideMainbarToolStripMenuItem.Checked = True
+        Me.HideMainbarToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
         Me.HideMainbarToolStripMenuItem.Name = "HideMainbarToolStripMenuItem"
         Me.HideMainbarToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.M), System.Windows.Forms.Keys)
         Me.HideMainbarToolStripMenuItem.Size = New System.Drawing.Size(173, 22)

@@ -83,6 +83,7 @@ Partial Class clientsetup
         '
         'ListView1
         '
+        Me.ListView1.ContextMenuStrip = Me.ContextMenuStrip2
         Me.ListView1.Columns.AddRange(new System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2})
         Me.ListView1.Font = New System.Drawing.Font("Impact", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.ListView1.Location = New System.Drawing.Point(12, 12)
