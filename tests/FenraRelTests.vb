@@ -49,11 +49,11 @@ Public Class FenraRelTests
     End Sub
 
     <Fact>
-    Public Sub PreferenceSavesThePasswordFieldsAndCancelLeavesThem()
+    Public Sub PreferenceSavesThePasswordFieldsWithoutBlankLinesAndCancelLeavesThem()
         Using form = Shown()
             Assert.NotNull(Opens(Of frmSettings)(Sub() form.PreferenceToolStripMenuItem.PerformClick(),
                                   Sub(d)
-                                      d.TextBox1.Text = "pass" & vbCrLf & "pin"
+                                      d.TextBox1.Text = "pass" & vbCrLf & vbCrLf & "pin"
                                       d.OK_Button.PerformClick()
                                   End Sub))
             Assert.Equal({"pass", "pin"}, FenraRel.My.Settings.PasswordFields.Cast(Of String)())
