@@ -192,7 +192,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             If Appearance.Options.UseFont AndAlso Appearance.Font IsNot Nothing Then owner.Font = Appearance.Font
-            owner.AutoCompleteCustomSource.AddRange(Items.Cast(Of Object).Select(Function(i) CStr(i)).ToArray())
         End Sub
     End Class
 End Namespace
