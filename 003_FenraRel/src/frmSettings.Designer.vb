@@ -40,6 +40,7 @@ Partial Class frmSettings
         'TextBox1
         '
         Me.TextBox1.Location = New System.Drawing.Point(12, 32)
+        Me.TextBox1.AcceptsReturn = True
         Me.TextBox1.Multiline = True
         Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox1.Size = New System.Drawing.Size(276, 125)
