@@ -73,7 +73,9 @@ Public Class FenraRelTests
         Using form = Shown()
             form.HideMainbarToolStripMenuItem.PerformClick()
             Assert.False(form.MenuStrip1.Visible)
-            form.HideMainbarToolStripMenuItem.PerformClick()
+            ' The bar is hidden with its item on it, so it comes back through the item's shortcut, Ctrl+M.
+            Dim processCmdKey = GetType(Form).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Assert.True(processCmdKey.Invoke(form, {Message.Create(form.Handle, &H100, New IntPtr(Keys.M), IntPtr.Zero), Keys.Control Or Keys.M}))
             Assert.True(form.MenuStrip1.Visible)
             form.HideToolbarToolStripMenuItem.PerformClick()
             Assert.False(form.ToolStrip1.Visible)
