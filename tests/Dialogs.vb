@@ -36,4 +36,18 @@ Module Dialogs
         click()
         Application.DoEvents()
     End Sub
+
+    ''' <summary>
+    ''' Sends a shortcut through the form's command-key path, as a key press does. Under Mono a
+    ''' shortcut is matched only when the message carries the form's handle.
+    ''' </summary>
+    Function Presses(form As Form, keys As Keys) As Boolean
+        Dim processCmdKey = GetType(Form).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return processCmdKey.Invoke(form, {Message.Create(form.Handle, &H100, New IntPtr(keys And Keys.KeyCode), IntPtr.Zero), keys})
+    End Function
+
+    ''' <summary>The text of a message box, which Mono shows as a form of its own.</summary>
+    Function Says(box As Form) As String
+        Return box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+    End Function
 End Module

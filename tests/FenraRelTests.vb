@@ -74,8 +74,7 @@ Public Class FenraRelTests
             form.HideMainbarToolStripMenuItem.PerformClick()
             Assert.False(form.MenuStrip1.Visible)
             ' The bar is hidden with its item on it, so it comes back through the item's shortcut, Ctrl+M.
-            Dim processCmdKey = GetType(Form).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Assert.True(processCmdKey.Invoke(form, {Message.Create(form.Handle, &H100, New IntPtr(Keys.M), IntPtr.Zero), Keys.Control Or Keys.M}))
+            Assert.True(Presses(form, Keys.Control Or Keys.M))
             Assert.True(form.MenuStrip1.Visible)
             form.HideToolbarToolStripMenuItem.PerformClick()
             Assert.False(form.ToolStrip1.Visible)
@@ -98,7 +97,7 @@ Public Class FenraRelTests
     End Sub
 
     <Fact>
-    Public Sub MiniHidesTheWindowAndTheTrayMenuHoldsItsItems()
+    Public Sub MiniHidesTheWindowTheTrayMenuHoldsItsItemsAndADoubleClickShowsItAgain()
         Dim form = Shown()
         form.MiniToolStripMenuItem.PerformClick()
         Assert.False(form.Visible)
@@ -107,6 +106,10 @@ Public Class FenraRelTests
         Assert.Equal({"Updater", "Get More Mods", "Get More Maps", "Get More Assets", "Login", "Login With", "My Account", "Preferences", "Quit"},
                      tray.Items.OfType(Of ToolStripMenuItem)().Select(Function(item) item.Text))
         Assert.NotNull(Opens(Of UpdaterDialog1)(Sub() tray.Items(0).PerformClick()))
+        Dim doubleClick = GetType(NotifyIcon).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Assert.Null(Opens(Of Form1)(Sub() doubleClick.Invoke(form.NotifyIcon1, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)}), Sub(d) d.DialogResult = DialogResult.Cancel))
+        Assert.True(form.Visible)
+        Assert.Equal(FormWindowState.Normal, form.WindowState)
         Ends(Sub() form.QuitToolStripMenuItem1.PerformClick())
         Assert.True(form.IsDisposed OrElse Not Application.OpenForms.Cast(Of Form)().Contains(form))
     End Sub
@@ -129,35 +132,59 @@ Public Class FenraRelTests
         Using server As New Net.HttpListener()
             server.Prefixes.Add(address)
             server.Start()
-            server.BeginGetContext(Sub(result)
-                                       Dim response = server.EndGetContext(result).Response
-                                       response.ContentLength64 = body.Length
-                                       response.OutputStream.Write(body, 0, body.Length)
-                                       response.Close()
-                                   End Sub, Nothing)
+            ' The file is served, and then one more request is answered as not found.
+            Dim answer As AsyncCallback = Nothing
+            answer = Sub(result)
+                         Dim context = server.EndGetContext(result)
+                         If context.Request.Url.AbsolutePath = "/client-test.txt" Then
+                             context.Response.ContentLength64 = body.Length
+                             context.Response.OutputStream.Write(body, 0, body.Length)
+                             server.BeginGetContext(answer, Nothing)
+                         Else
+                             context.Response.StatusCode = 404
+                         End If
+                         context.Response.Close()
+                     End Sub
+            server.BeginGetContext(answer, Nothing)
             Dim saved = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Downloads", "client-test.txt")
             IO.File.Delete(saved)
             Using form = Shown()
-                form.SearchControl2.Text = address & "client-test.txt"
+                Assert.Equal("Download Complete", Downloads(form, address & "client-test.txt"))
+                Assert.Equal(body, IO.File.ReadAllBytes(saved))
+                Assert.Contains("404", Downloads(form, address & "missing.txt"))
+                ' An address bar without an absolute address starts nothing.
+                form.SearchControl2.Text = "client-test.txt"
                 form.btnStartDownload.PerformClick()
-                Assert.Equal("Download in Progress", form.btnStartDownload.Text)
-                ' The completion handler shows a message box, which the timer closes.
-                Opens(Of Form)(Sub()
-                                   Dim waited = Stopwatch.StartNew()
-                                   Do Until form.btnStartDownload.Enabled OrElse waited.Elapsed.TotalSeconds > 20
-                                       Application.DoEvents()
-                                       Threading.Thread.Sleep(10)
-                                   Loop
-                               End Sub, Sub(box) box.Close())
-                Assert.Equal("Start Download", form.btnStartDownload.Text)
+                Assert.True(form.btnStartDownload.Enabled)
             End Using
-            Assert.Equal(body, IO.File.ReadAllBytes(saved))
             IO.File.Delete(saved)
+            IO.File.Delete(IO.Path.Combine(IO.Path.GetDirectoryName(saved), "missing.txt"))
         End Using
     End Sub
 
+    ''' <summary>Starts the address bar's download and returns what the message box at its end says.</summary>
+    Private Function Downloads(form As Form1, address As String) As String
+        Dim said As String = Nothing
+        form.SearchControl2.Text = address
+        form.btnStartDownload.PerformClick()
+        Assert.Equal("Download in Progress", form.btnStartDownload.Text)
+        ' The completion handler shows a message box, which the timer closes.
+        Opens(Of Form)(Sub()
+                           Dim waited = Stopwatch.StartNew()
+                           Do Until form.btnStartDownload.Enabled OrElse waited.Elapsed.TotalSeconds > 20
+                               Application.DoEvents()
+                               Threading.Thread.Sleep(10)
+                           Loop
+                       End Sub, Sub(box)
+                                    said = Says(box)
+                                    box.Close()
+                                End Sub)
+        Assert.Equal("Start Download", form.btnStartDownload.Text)
+        Return said
+    End Function
+
     <Fact>
-    Public Sub PageMenuOpensSecurityInfoGrabImagesAndPropertiesEmptyWithNoPage()
+    Public Sub PageMenuOpensSecurityInfoGrabImagesAndPropertiesEmptyAndRefreshDoesNothingWithNoPage()
         Using form = Shown()
             Dim info = Opens(Of frmSecInfo)(Sub() form.ToolStripMenuItem21.PerformClick())
             Assert.Equal("", info.LabelAddress.Text)
@@ -165,6 +192,61 @@ Public Class FenraRelTests
             Assert.Empty(images.ListBox1.Items)
             Dim properties = Opens(Of frmProperties)(Sub() form.ToolStripMenuItem19.PerformClick())
             Assert.Null(properties.PropertyGrid1.SelectedObject)
+            form.ToolStripButton13.PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddToFavoritesSavesTheGivenPage()
+        Dim folder = Environment.GetFolderPath(Environment.SpecialFolder.Favorites)
+        If folder = "" Then folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Favorites")
+        Dim saved = IO.Path.Combine(folder, "Client test page.url")
+        Using form As New Form1()
+            form.AddToFavorites("https://portal.example/forum/", "Client test page")
+        End Using
+        Assert.Contains("URL=https://portal.example/forum/", IO.File.ReadAllText(saved))
+        IO.File.Delete(saved)
+    End Sub
+
+    <Fact>
+    Public Sub MyGamesReportsAMissingProgramInTheMainWindowAndInHelp()
+        Using form = Shown(), help As New Help()
+            help.Show()
+            For Each item In {form.MyGamesToolStripMenuItem, help.MyGamesToolStripMenuItem}
+                Dim said As String = Nothing
+                Opens(Of Form)(Sub() item.PerformClick(), Sub(box)
+                                                              said = Says(box)
+                                                              box.Close()
+                                                          End Sub)
+                Assert.EndsWith("mygames.exe", said)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HelpLeavesCtrlCToCopy()
+        Using help As New Help()
+            help.Show()
+            Try
+                Presses(help, Keys.Control Or Keys.C)
+            Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is NullReferenceException
+                ' With no web engine here WebBrowser1 has no document for Copy to work on.
+            End Try
+            Assert.True(help.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DisableRunsTheConnectionsDisableVerbAndSkipsAConnectionWithoutOne()
+        Using dialog As New connecterDialog2()
+            dialog.Show()
+            FakeShell.Verbs = {"Disa&ble", "Properties"}
+            dialog.Button2.PerformClick()
+            Assert.Equal("Disa&ble", FakeVerb.Done)
+            FakeVerb.Done = Nothing
+            FakeShell.Verbs = {"Properties"}
+            dialog.Button2.PerformClick()
+            Assert.Null(FakeVerb.Done)
         End Using
     End Sub
 End Class

@@ -20,4 +20,13 @@ Module AppManager
     Public Sub ShowOrganizeFavorites()
         Process.Start(Environment.GetFolderPath(Environment.SpecialFolder.Favorites))
     End Sub
+
+    ''' <summary>Starts an installed program; one that is missing is reported instead of ending the client.</summary>
+    Public Sub StartProgram(path As String)
+        Try
+            Process.Start(path)
+        Catch ex As System.ComponentModel.Win32Exception
+            MessageBox.Show(ex.Message & vbCrLf & path)
+        End Try
+    End Sub
 End Module

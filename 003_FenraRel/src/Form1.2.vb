@@ -306,8 +306,9 @@ Partial Public Class Form1
         Application.Exit()
     End Sub
     Private Sub NotifyIcon1_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
-        ' Shows the form again after MiniToolStripMenuItem_Click has hidden it.
-        Me.ShowDialog()
+        ' Shows the form again after MiniToolStripMenuItem_Click has hidden it, in the state it had.
+        Me.Show()
+        Me.WindowState = _laststate
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
@@ -352,9 +353,9 @@ Partial Public Class Form1
 
 
     Private Sub MyGamesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MyGamesToolStripMenuItem.Click
-        ' The path is fixed. The tool must be installed there, or Process.Start throws
-        ' Win32Exception. The same applies to the other fixed paths in this form.
-        Process.Start("C:\Program Files (x86)\DalleNex\FenraRel\My Games\mygames.exe")
+        ' The path is fixed. The tool must be installed there, or StartProgram reports it missing.
+        ' The same applies to the other fixed paths in this form.
+        AppManager.StartProgram("C:\Program Files (x86)\DalleNex\FenraRel\My Games\mygames.exe")
     End Sub
 
     Private Sub AdminStuffToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AdminStuffToolStripMenuItem.Click
@@ -386,7 +387,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton13_Click(sender As Object, e As EventArgs) Handles ToolStripButton13.Click
-        If Not WebBrowser.Url.Equals("about:blank") Then
+        If WebBrowser5.Url IsNot Nothing AndAlso Not WebBrowser5.Url.Equals("about:blank") Then
             WebBrowser5.Refresh()
         End If
     End Sub
@@ -483,11 +484,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AboutClientToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles AboutClientToolStripMenuItem1.Click
-        Process.Start("C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Community About.exe")
+        AppManager.StartProgram("C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Community About.exe")
     End Sub
 
     Private Sub LaunchClientAppsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LaunchClientAppsToolStripMenuItem.Click
-        Process.Start("C:\Program Files (x86)\DalleNex\FenraRel\FenraRel.exe")
+        AppManager.StartProgram("C:\Program Files (x86)\DalleNex\FenraRel\FenraRel.exe")
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
@@ -522,11 +523,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AddToFavoritesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
-        AppManager.CurrentBrowser.AddToFavorites(WebBrowser.Url.ToString, WebBrowser.DocumentTitle)
+        AppManager.CurrentBrowser.AddToFavorites(WebBrowser5.Url.ToString, WebBrowser5.DocumentTitle)
     End Sub
 
     ''' <summary>
-    ''' Adds the current page to the Windows favorites through a ShellUIHelper object.
+    ''' Adds the given page to the Windows favorites through a ShellUIHelper object.
     ''' </summary>
     Public Sub AddToFavorites(Optional ByVal strURL As String = "", Optional ByVal strTitle As String = "")
 
@@ -539,7 +540,7 @@ Partial Public Class Form1
             objShell = New exBrowser.ShellUIHelper
 
             'Add object to favorites
-            objShell.AddFavorite(Document.Url.ToString, DocumentTitle.ToString)
+            objShell.AddFavorite(strURL, strTitle)
 
         Catch ex As Exception
             'Error
@@ -627,7 +628,7 @@ Partial Public Class Form1
         Try
             ' Filter entries must alternate description and pattern, separated by "|". An odd
             ' number of parts makes this assignment throw ArgumentException.
-            DialogBox.Filter = "HTML Files (*.htm)|*.htm|HTML Files (*.html)|*.html|" & "TextFiles(*.txt)|*.txt|Gif Files (*.gif)|*.gif|" & "JPEG Files (*.jpg)|*.jpeg|PNG Files (*.png)|*.png|" & "Art Files (*.art)|*.art|AU Fles (*.au)|*.au|" & "AIFF Files (*.aif|*.aiff|XBM Files (*.xbm)|*.xbm|" & "All Files (*.*)|*.*"
+            DialogBox.Filter = "HTML Files (*.htm)|*.htm|HTML Files (*.html)|*.html|" & "TextFiles(*.txt)|*.txt|Gif Files (*.gif)|*.gif|" & "JPEG Files (*.jpg)|*.jpg;*.jpeg|PNG Files (*.png)|*.png|" & "Art Files (*.art)|*.art|AU Fles (*.au)|*.au|" & "AIFF Files (*.aif|*.aiff|XBM Files (*.xbm)|*.xbm|" & "All Files (*.*)|*.*"
             DialogBox.Title = " Open File "
             DialogBox.ShowDialog()
             ' On Cancel, FileName stays empty. VB compares Nothing as an empty string, so this
@@ -673,7 +674,9 @@ Partial Public Class Form1
         AddHandler client.DownloadFileCompleted, AddressOf client_DownloadCompleted
 
         ' The address bar's address is saved under its file name in the user's Downloads folder.
-        Dim address As New Uri(SearchControl2.Text)
+        ' Without an absolute address there is nothing to download.
+        Dim address As Uri = Nothing
+        If Not Uri.TryCreate(SearchControl2.Text, UriKind.Absolute, address) Then Return
         Dim downloads = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Downloads")
         Directory.CreateDirectory(downloads)
         client.DownloadFileAsync(address, Path.Combine(downloads, Path.GetFileName(address.LocalPath)))
@@ -694,21 +697,21 @@ Partial Public Class Form1
         Dim bytesIn As Double = [Double].Parse(e.BytesReceived.ToString())
         Dim totalBytes As Double = [Double].Parse(e.TotalBytesToReceive.ToString())
         ' For example, 512 of 2048 bytes gives 512 / 2048 * 100 = 25. TotalBytesToReceive is -1
-        ' when the server sends no length. ProgressBar1.Value only accepts values from Minimum to
-        ' Maximum.
+        ' when the server sends no length, and the bar then stays as it is, since
+        ' ProgressBar1.Value only accepts values from Minimum to Maximum.
         Dim percentage As Double = bytesIn / totalBytes * 100
         ' Truncate rounds down, so 99.9 shows as 99, and 100 appears only once every byte has
         ' arrived.
-        ProgressBar1.Value = [Int32].Parse(Math.Truncate(percentage).ToString())
+        If totalBytes > 0 Then ProgressBar1.Value = [Int32].Parse(Math.Truncate(percentage).ToString())
     End Sub
 
     ''' <summary>
     ''' This runs after success, failure or cancellation alike, so restoring the button here enables
-    ''' it again in every case.
+    ''' it again in every case. A failed download shows its error instead of "Download Complete".
     ''' </summary>
     Private Sub client_DownloadCompleted(ByVal sender As Object,
             ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
-        MessageBox.Show("Download Complete")
+        MessageBox.Show(If(e.Error Is Nothing, "Download Complete", e.Error.Message))
 
         btnStartDownload.Text = "Start Download"
         btnStartDownload.Enabled = True
@@ -788,7 +791,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LaunchDownloadManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LaunchDownloadManagerToolStripMenuItem.Click
-        Process.Start("C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Download Manager.exe")
+        AppManager.StartProgram("C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Download Manager.exe")
 
     End Sub
 

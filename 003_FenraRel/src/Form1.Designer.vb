@@ -1802,8 +1802,7 @@ Partial Class Form1
     "ce.exe"
         Me.JumpListItemTask5.Path = "C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Community Preferen" &
     "ce.exe"
-        Me.JumpListItemTask5.WorkingDirectory = "C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Community Preferen" &
-    "ce.exe"
+        Me.JumpListItemTask5.WorkingDirectory = "C:\Program Files (x86)\DalleNex\FenraRel"
         '
         'JumpListItemTask7
         '
@@ -1811,8 +1810,7 @@ Partial Class Form1
         Me.JumpListItemTask7.IconPath = "C:\Users\jdoe\Pictures\Feature\FenraRel\data\button\downloads.png"
         Me.JumpListItemTask7.Path = "C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Download Manager.ex" &
     "e"
-        Me.JumpListItemTask7.WorkingDirectory = "C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Download Manager.ex" &
-    "e"
+        Me.JumpListItemTask7.WorkingDirectory = "C:\Program Files (x86)\DalleNex\FenraRel"
         '
         'JumpListCategory2
         '
@@ -1833,7 +1831,7 @@ Partial Class Form1
         Me.JumpListItemTask4.Caption = "About Client"
         Me.JumpListItemTask4.IconPath = "C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Community About.exe"
         Me.JumpListItemTask4.Path = "C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Community About.exe"
-        Me.JumpListItemTask4.WorkingDirectory = "C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Community About.exe"
+        Me.JumpListItemTask4.WorkingDirectory = "C:\Program Files (x86)\DalleNex\FenraRel"
         '
         'AlertControl1
         '

@@ -114,9 +114,8 @@ Public Class Help
         Me.WebBrowser1.Navigate(New Uri("https://www.gamehub.example/staffactivity/"))
     End Sub
     Private Sub MyGamesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MyGamesToolStripMenuItem.Click
-        ' Fixed install path. Process.Start raises Win32Exception when the file is missing, and
-        ' nothing here catches it.
-        System.Diagnostics.Process.Start("C:\Program Files (x86)\DalleNex\FenraRel\data\My Games\mygames.exe")
+        ' Fixed install path. StartProgram reports it when the file is missing.
+        AppManager.StartProgram("C:\Program Files (x86)\DalleNex\FenraRel\data\My Games\mygames.exe")
     End Sub
     Private Sub CopyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem.Click
         ' Document is Nothing until a page has loaded, so these edit commands need a loaded page
@@ -150,12 +149,12 @@ Public Class Help
     Private Sub AboutClientToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles AboutClientToolStripMenuItem1.Click
         ' Same fixed-path rule as My Games. Moving the install folder breaks this launcher and the
         ' two below.
-        System.Diagnostics.Process.Start("C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Community About.exe")
+        AppManager.StartProgram("C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Community About.exe")
     End Sub
     Private Sub LaunchClientAppsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LaunchClientAppsToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("C:\Program Files (x86)\DalleNex\FenraRel\FenraRel.exe")
+        AppManager.StartProgram("C:\Program Files (x86)\DalleNex\FenraRel\FenraRel.exe")
     End Sub
     Private Sub LaunchDownloadManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LaunchDownloadManagerToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Download Manager.exe")
+        AppManager.StartProgram("C:\Program Files (x86)\DalleNex\FenraRel\LorreVik Download Manager.exe")
     End Sub
 End Class

@@ -108,8 +108,8 @@ Public Class connecterDialog2
                     Next
 
                     ' Disable runs only when no Enable verb was found, so an already disabled
-                    ' connection is left alone.
-                    If blnLocalAreaExists Then objVerbDisable.DoIt()
+                    ' connection is left alone, and only when a Disable verb was found.
+                    If blnLocalAreaExists AndAlso objVerbDisable IsNot Nothing Then objVerbDisable.DoIt()
 
                 End If
 
