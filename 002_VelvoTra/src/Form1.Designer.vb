@@ -253,7 +253,7 @@ Partial Class Form1
         'RunAsToolStripMenuItem
         '
         Me.RunAsToolStripMenuItem.Name = "RunAsToolStripMenuItem"
-        Me.RunAsToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.R), System.Windows.Forms.Keys)
+        Me.RunAsToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) Or System.Windows.Forms.Keys.R), System.Windows.Forms.Keys)
         Me.RunAsToolStripMenuItem.Size = New System.Drawing.Size(205, 22)
         Me.RunAsToolStripMenuItem.Text = "Run As Administrator"
         '
@@ -463,8 +463,7 @@ Partial Class Form1
         Me.JumpListItemTask3.IconPath = Nothing
         Me.JumpListItemTask3.Path = "C:\Program Files (x86)\DalleNex\LorreVik Community Client\LorreVik Community Clie" &
     "nt.exe"
-        Me.JumpListItemTask3.WorkingDirectory = "C:\Program Files (x86)\DalleNex\LorreVik Community Client\LorreVik Community Clie" &
-    "nt.exe"
+        Me.JumpListItemTask3.WorkingDirectory = "C:\Program Files (x86)\DalleNex\LorreVik Community Client"
         '
         'JumpListItemTask4
         '
@@ -472,8 +471,7 @@ Partial Class Form1
         Me.JumpListItemTask4.IconPath = Nothing
         Me.JumpListItemTask4.Path = "C:\Program Files (x86)\DalleNex\LorreVik Community Client\LorreVik Community Pref" &
     "erence.exe"
-        Me.JumpListItemTask4.WorkingDirectory = "C:\Program Files (x86)\DalleNex\LorreVik Community Client\LorreVik Community Pref" &
-    "erence.exe"
+        Me.JumpListItemTask4.WorkingDirectory = "C:\Program Files (x86)\DalleNex\LorreVik Community Client"
         '
         'JumpListCategory2
         '
@@ -494,8 +492,7 @@ Partial Class Form1
         Me.JumpListItemTask2.IconPath = Nothing
         Me.JumpListItemTask2.Path = "C:\Program Files (x86)\DalleNex\LorreVik Community Client\LorreVik Community Abou" &
     "t.exe"
-        Me.JumpListItemTask2.WorkingDirectory = "C:\Program Files (x86)\DalleNex\LorreVik Community Client\LorreVik Community Abou" &
-    "t.exe"
+        Me.JumpListItemTask2.WorkingDirectory = "C:\Program Files (x86)\DalleNex\LorreVik Community Client"
         '
         'RadButton1
         '
@@ -536,7 +533,7 @@ Partial Class Form1
         'GetMoreModsToolStripMenuItem
         '
         Me.GetMoreModsToolStripMenuItem.Name = "GetMoreModsToolStripMenuItem"
-        Me.GetMoreModsToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D7), System.Windows.Forms.Keys)
+        Me.GetMoreModsToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D5), System.Windows.Forms.Keys)
         Me.GetMoreModsToolStripMenuItem.Size = New System.Drawing.Size(182, 22)
         Me.GetMoreModsToolStripMenuItem.Text = "Get More Mods"
         '
