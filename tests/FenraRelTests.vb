@@ -106,6 +106,7 @@ Public Class FenraRelTests
         Assert.Equal({"Updater", "Get More Mods", "Get More Maps", "Get More Assets", "Login", "Login With", "My Account", "Preferences", "Quit"},
                      tray.Items.OfType(Of ToolStripMenuItem)().Select(Function(item) item.Text))
         Assert.NotNull(Opens(Of UpdaterDialog1)(Sub() tray.Items(0).PerformClick()))
+        ' Were it shown as a dialog again, DialogResult would end that dialog (Mono's Close does not).
         Dim doubleClick = GetType(NotifyIcon).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Assert.Null(Opens(Of Form1)(Sub() doubleClick.Invoke(form.NotifyIcon1, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)}), Sub(d) d.DialogResult = DialogResult.Cancel))
         Assert.True(form.Visible)
