@@ -6,7 +6,5 @@ Imports System.Net.Mail
 
 Partial Public Class Form1
     Inherits Form
-#Region "InitializeComponent()"
-#End Region
 
 End Class
