@@ -3,15 +3,14 @@ Imports System.ComponentModel
 Public Class Form1
 
     Private Sub RunAsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RunAsToolStripMenuItem.Click
-        Dim exeName As String = Application.ExecutablePath
         Dim startInfo As ProcessStartInfo = New ProcessStartInfo()
         ' The runas verb takes effect only through the shell, so shell execution must stay on.
         startInfo.UseShellExecute = True
         startInfo.WorkingDirectory = Environment.CurrentDirectory
-        startInfo.FileName = exeName
+        startInfo.FileName = Application.ExecutablePath
         startInfo.Verb = "runas"
         Try
-            Dim p As Process = Process.Start(startInfo)
+            Process.Start(startInfo)
         Catch ex As Win32Exception
             ' Declining the elevation prompt raises Win32Exception; returning keeps this instance
             ' open.

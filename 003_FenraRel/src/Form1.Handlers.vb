@@ -190,7 +190,7 @@ Partial Public Class Form1
         procInfo.FileName = Application.ExecutablePath
         procInfo.Verb = "runas"
         Try
-            Dim proc As System.Diagnostics.Process = System.Diagnostics.Process.Start(procInfo)
+            System.Diagnostics.Process.Start(procInfo)
         Catch ex As System.ComponentModel.Win32Exception
 
             ' Declining the elevation prompt raises Win32Exception. Returning here keeps the
@@ -274,14 +274,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PreferenceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PreferenceToolStripMenuItem.Click
-        Dim settingsForm As New frmSettings()
         ' Opens modally with this form as owner, so the main window stays blocked until the
         ' settings dialog closes.
         frmSettings.ShowDialog(Me)
     End Sub
 
     Private Sub ToolStripButton12_Click(sender As Object, e As EventArgs) Handles ToolStripButton12.Click
-        Dim settingsForm As New frmSettings()
         frmSettings.ShowDialog(Me)
     End Sub
 
@@ -544,7 +542,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
             'Error
-            Throw New Exception(ex.Message.ToString)
+            Throw New Exception(ex.Message)
 
         End Try
 
@@ -637,7 +635,7 @@ Partial Public Class Form1
                 WebBrowser5.Navigate(DialogBox.FileName)
             End If
         Catch ex As Exception
-            Throw New Exception(ex.Message.ToString)
+            Throw New Exception(ex.Message)
 
         End Try
     End Sub
@@ -694,15 +692,15 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub client_ProgressChanged(ByVal sender As Object,
             ByVal e As System.Net.DownloadProgressChangedEventArgs)
-        Dim bytesIn As Double = [Double].Parse(e.BytesReceived.ToString())
-        Dim totalBytes As Double = [Double].Parse(e.TotalBytesToReceive.ToString())
+        Dim bytesIn As Double = e.BytesReceived
+        Dim totalBytes As Double = e.TotalBytesToReceive
         ' For example, 512 of 2048 bytes gives 512 / 2048 * 100 = 25. TotalBytesToReceive is -1
         ' when the server sends no length, and the bar then stays as it is, since
         ' ProgressBar1.Value only accepts values from Minimum to Maximum.
         Dim percentage As Double = bytesIn / totalBytes * 100
         ' Truncate rounds down, so 99.9 shows as 99, and 100 appears only once every byte has
         ' arrived.
-        If totalBytes > 0 Then ProgressBar1.Value = [Int32].Parse(Math.Truncate(percentage).ToString())
+        If totalBytes > 0 Then ProgressBar1.Value = CInt(Math.Truncate(percentage))
     End Sub
 
     ''' <summary>
@@ -767,7 +765,7 @@ Partial Public Class Form1
 
 
         Catch ex As Exception
-            Throw New Exception(ex.Message.ToString(), ex.InnerException)
+            Throw New Exception(ex.Message, ex.InnerException)
 
         Finally
             pDom = Nothing

@@ -18,7 +18,7 @@ Public Class connecterDialog2
     ''' both handlers.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim objShell = CreateObject("Shell.Application")
+        Dim objShell
         Dim objNetWorkFolder
         Dim objFN_Item
         Dim objLocalAreaConnections
@@ -31,7 +31,6 @@ Public Class connecterDialog2
         Const conVerbEnable = "En&able"
         Const conVerbDisable = "Disa&ble"
 
-        Dim objShell2 = CreateObject("Shell.Application")
         Dim objControlPanel
         Dim blnLocalAreaExists
         Dim objVerbEnable, objVerbDisable
@@ -125,7 +124,7 @@ Public Class connecterDialog2
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
 
-        Dim objShell = CreateObject("Shell.Application")
+        Dim objShell
         Dim objNetWorkFolder
         Dim objFN_Item
         Dim objLocalAreaConnections
@@ -136,7 +135,6 @@ Public Class connecterDialog2
         Const conVerbEnable = "En&able"
         Const conVerbDisable = "Disa&ble"
 
-        Dim objShell2 = CreateObject("Shell.Application")
         Dim objControlPanel
         Dim blnLocalAreaExists
         Dim objVerbEnable, objVerbDisable
