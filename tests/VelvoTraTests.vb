@@ -17,7 +17,7 @@ Public Class VelvoTraTests
     <Fact>
     Public Sub SelectAllAndCopyFromTheRightClickMenuAndCopyFromEdit()
         Using form = Shown()
-            form.SeleToolStripMenuItem.PerformClick()
+            form.SelectAllToolStripMenuItem.PerformClick()
             Assert.Equal(form.RichTextBox1.Text, form.RichTextBox1.SelectedText)
             Clipboard.Clear()
             form.CopyToolStripMenuItem.PerformClick()

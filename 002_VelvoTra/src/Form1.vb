@@ -31,7 +31,7 @@ Public Class Form1
         RichTextBox1.Redo()
     End Sub
 
-    Private Sub SeleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SeleToolStripMenuItem.Click
+    Private Sub SelectAllToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectAllToolStripMenuItem.Click
         RichTextBox1.SelectAll()
     End Sub
 
@@ -39,7 +39,7 @@ Public Class Form1
 
     Private Sub SelectToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectToolStripMenuItem.Click
         ' With no arguments this is Control.Select, which only gives the box focus. It selects no
-        ' text, unlike SelectAll on SeleToolStripMenuItem.
+        ' text, unlike SelectAll on SelectAllToolStripMenuItem.
         RichTextBox1.Select()
     End Sub
 

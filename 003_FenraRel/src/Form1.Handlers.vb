@@ -32,7 +32,7 @@ Partial Public Class Form1
         AboutClient.ShowDialog()
     End Sub
 
-    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem2.Click
+    Private Sub AboutToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem2.Click
         AboutClient.ShowDialog()
     End Sub
 
@@ -716,11 +716,11 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub WebBrowser1_DocumentTitleChanged(sender As Object, e As EventArgs) Handles WebBrowser5.DocumentTitleChanged
+    Private Sub WebBrowser5_DocumentTitleChanged(sender As Object, e As EventArgs) Handles WebBrowser5.DocumentTitleChanged
         SearchControl2.Text = WebBrowser5.Url.ToString
     End Sub
 
-    Private Sub WebBrowser1_Navigated(sender As Object, e As WebBrowserNavigatedEventArgs) Handles WebBrowser5.Navigated
+    Private Sub WebBrowser5_Navigated(sender As Object, e As WebBrowserNavigatedEventArgs) Handles WebBrowser5.Navigated
         SearchControl2.Text = WebBrowser5.Url.ToString
     End Sub
 
