@@ -800,10 +800,10 @@ Partial Public Class Form1
             .Maximum = 100
             .Step = 5
             Dim intValue As Integer = 0
-            Do Until intValue > 100
+            Do Until intValue > .Maximum
                 Me.ProgressBar1.Value = intValue
                 Threading.Thread.Sleep(35)
-                intValue = intValue + 5
+                intValue = intValue + .Step
             Loop
         End With
     End Sub
